@@ -6,7 +6,7 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the modal message boxes that the code under test shows. Under Mono a message box is a
 ''' form in Application.OpenForms: this Windows Forms timer, started before the call, keeps each
-''' box's text and presses its button named Answer.
+''' box's text and presses its button named Answer, or its OK button where it has no such one.
 ''' </summary>
 Public Class MessageBoxes
     Implements IDisposable
@@ -26,7 +26,7 @@ Public Class MessageBoxes
                 Answered.Add(Box)
                 Texts.Add(Box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box))
                 For Each Control As Control In Box.Controls
-                    If Control.Text = Answer Then CType(Control, Button).PerformClick()
+                    If Control.Text = Answer OrElse Control.Text = "OK" Then CType(Control, Button).PerformClick()
                 Next
             End If
         Next
