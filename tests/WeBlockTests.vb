@@ -8,7 +8,7 @@ Public Class WeBlockTests
     Implements IDisposable
     Private ReadOnly SitesFile As String = Path.Combine(WeBlock.WeBlock.ShowPath(), "Sites.wblist")
     Private ReadOnly SavedFile As String
-    Private ReadOnly SavedLists As List(Of String)() = {WeBlock.WeBlock.WSites.ToList, WeBlock.WeBlock.BSites.ToList, WeBlock.WeBlock.RWSites.ToList, WeBlock.WeBlock.RBSites.ToList, WeBlock.WeBlock.SList.ToList}
+    Private ReadOnly SavedLists As List(Of String)() = Lists().Select(Function(List) List.ToList).ToArray
 
     Public Sub New()
         If File.Exists(SitesFile) Then SavedFile = File.ReadAllText(SitesFile) : File.Delete(SitesFile)
