@@ -42,6 +42,7 @@ Public Class WeBlockTests
     Public Sub GetRootSiteAddressKeepsTheLowerCasedHostOnly()
         Assert.Equal("example.hu", WeBlock.WeBlock.GetRootSiteAddress("HTTP://WWW.Example.hu/a/b"))
         Assert.Equal("example.hu", WeBlock.WeBlock.GetRootSiteAddress("http://example.hu/"))
+        Assert.Equal("example.hu", WeBlock.WeBlock.GetRootSiteAddress("https://www.example.hu/a"))
         Assert.Equal("example.hu", WeBlock.WeBlock.GetRootSiteAddress("www.example.hu\x"))
         Assert.Equal("sub.example.hu", WeBlock.WeBlock.GetRootSiteAddress("sub.example.hu"))
     End Sub

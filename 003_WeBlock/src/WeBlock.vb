@@ -105,6 +105,7 @@ Public Class WeBlock
     Public Shared Function GetRootSiteAddress(ByVal Site As String) As String
         Dim Temp As String = ""
         Temp = Site.ToLower
+        If Temp.StartsWith("https://") Then Temp = Temp.Remove(0, 8)
         Select Case True
             Case Temp.StartsWith("http:/") AndAlso Temp.Substring(7).StartsWith("www.")
                 Temp = Temp.Remove(0, 11)
