@@ -124,6 +124,15 @@ Public Class WeBlockTests
         File.Delete(SitesFile)
         Panel.Close()
         Assert.Equal("W:trusted.hu" & vbCrLf & "RW:db.hu", File.ReadAllText(SitesFile))
+        File.WriteAllText(SitesFile, "B:bad.hu")
+        WeBlock.WeBlock.ShowControlPanel()
+        Panel = OpenForm(Of WeBlock.MainPanel)()
+        Using Boxes As New MessageBoxes("Yes")
+            Panel.SiteListBox.Items(0).Selected = True
+            Panel.SiteListBox.ContextMenuStrip.Items("TörlésToolStripMenuItem").PerformClick()
+        End Using
+        Assert.Equal(0, Panel.SiteListBox.Items.Count)
+        Assert.Equal("", File.ReadAllText(SitesFile))
     End Sub
 
     <Fact>

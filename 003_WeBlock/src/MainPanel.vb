@@ -70,13 +70,14 @@ Public Class MainPanel
     ''' Writes one line per row as a prefix and the address: W for trusted, B for dangerous, RW and
     ''' RB for the database statuses. For example, rows "a.hu" trusted and "b.hu" dangerous give
     ''' "W:a.hu", CRLF, "B:b.hu". Rows with any other status text are skipped. With an empty list
-    ''' the file is not written at all.
+    ''' the file is emptied.
     ''' </summary>
     Function SaveSiteList() As Boolean
         Dim toberrint As String = ""
         Dim Fullstr As String = ""
         Try
             If SiteListBox.Items.Count = 0 Then
+                System.IO.File.WriteAllText(My.Application.Info.DirectoryPath & "\Sites.wblist", "")
             Else
                 Dim i As Integer = 0
                 Do Until i >= SiteListBox.Items.Count
@@ -199,7 +200,7 @@ Public Class MainPanel
     End Sub
 
     ''' <summary>
-    ''' The list is saved on every close. With an empty list nothing is written.
+    ''' The list is saved on every close, an empty list as an empty file.
     ''' </summary>
     Private Sub MainPanel_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         SaveSiteList()
