@@ -83,28 +83,27 @@ Public Class WeBlock
         ' This host is reported as clean before any list is consulted, even if it is blacklisted.
         If GetRootSiteAddress(site) = "forum.example" Then
             ShowWarning(site, WarningType.Clean)
-            Return 1
-        ElseIf True = BSites.Contains(GetRootSiteAddress(site)) Then
+            Return WarningType.Clean
+        ElseIf BSites.Contains(GetRootSiteAddress(site)) Then
             ShowWarning(site, WarningType.Warning)
-            Return 0
-        ElseIf True = WSites.Contains(GetRootSiteAddress(site)) Then
+            Return WarningType.Warning
+        ElseIf WSites.Contains(GetRootSiteAddress(site)) Then
             ShowWarning(site, WarningType.Clean)
-            Return 1
-        ElseIf True = RWSites.Contains(GetRootSiteAddress(site)) Then
+            Return WarningType.Clean
+        ElseIf RWSites.Contains(GetRootSiteAddress(site)) Then
             ShowWarning(site, WarningType.Clean)
-            Return 1
-        ElseIf True = RBSites.Contains(GetRootSiteAddress(site)) Then
+            Return WarningType.Clean
+        ElseIf RBSites.Contains(GetRootSiteAddress(site)) Then
             ShowWarning(site, WarningType.Warning)
-            Return 0
+            Return WarningType.Warning
         Else
             ShowWarning(site, WarningType.Unknown)
-            Return 2
+            Return WarningType.Unknown
         End If
     End Function
 
     Public Shared Function GetRootSiteAddress(ByVal Site As String) As String
-        Dim Temp As String = ""
-        Temp = Site.ToLower
+        Dim Temp As String = Site.ToLower
         If Temp.StartsWith("https://") Then Temp = Temp.Remove(0, 8)
         Select Case True
             Case Temp.StartsWith("http:/") AndAlso Temp.Substring(7).StartsWith("www.")
