@@ -45,23 +45,22 @@ Public Class MainPanel
                 Exit Sub
             End If
         End If
-        Dim actindex As Integer = 0
         LoadDatabase()
         SiteListBox.Items.Clear()
-        For Each foo As String In WSites
-            SiteListBox.Items.Add(foo)
+        For Each Site As String In WSites
+            SiteListBox.Items.Add(Site)
             SiteListBox.Items(SiteListBox.Items.Count - 1).SubItems.Add("Megbízható")
         Next
-        For Each foo2 As String In BSites
-            SiteListBox.Items.Add(foo2)
+        For Each Site As String In BSites
+            SiteListBox.Items.Add(Site)
             SiteListBox.Items(SiteListBox.Items.Count - 1).SubItems.Add("Veszélyes")
         Next
-        For Each foo3 As String In RWSites
-            SiteListBox.Items.Add(foo3)
+        For Each Site As String In RWSites
+            SiteListBox.Items.Add(Site)
             SiteListBox.Items(SiteListBox.Items.Count - 1).SubItems.Add("Megbízható (Adatbázis szerint)")
         Next
-        For Each foo4 As String In RBSites
-            SiteListBox.Items.Add(foo4)
+        For Each Site As String In RBSites
+            SiteListBox.Items.Add(Site)
             SiteListBox.Items(SiteListBox.Items.Count - 1).SubItems.Add("Veszélyes (Adatbázis szerint)")
         Next
     End Sub
@@ -73,7 +72,7 @@ Public Class MainPanel
     ''' the file is emptied.
     ''' </summary>
     Function SaveSiteList() As Boolean
-        Dim toberrint As String = ""
+        Dim Line As String = ""
         Dim Fullstr As String = ""
         Try
             If SiteListBox.Items.Count = 0 Then
@@ -84,37 +83,37 @@ Public Class MainPanel
 
                     Select Case True
                         Case SiteListBox.Items(i).SubItems(1).Text = "Veszélyes"
-                            toberrint = "B:" & SiteListBox.Items(i).SubItems(0).Text
+                            Line = "B:" & SiteListBox.Items(i).SubItems(0).Text
                             ' No line break follows the final row, so the file does not end with
                             ' an empty line.
                             If i = SiteListBox.Items.Count - 1 Then
-                                Fullstr &= toberrint
+                                Fullstr &= Line
                             Else
-                                Fullstr &= toberrint & vbCrLf
+                                Fullstr &= Line & vbCrLf
                             End If
                             i += 1
                         Case SiteListBox.Items(i).SubItems(1).Text = "Megbízható"
-                            toberrint = "W:" & SiteListBox.Items(i).Text
+                            Line = "W:" & SiteListBox.Items(i).Text
                             If i = SiteListBox.Items.Count - 1 Then
-                                Fullstr &= toberrint
+                                Fullstr &= Line
                             Else
-                                Fullstr &= toberrint & vbCrLf
+                                Fullstr &= Line & vbCrLf
                             End If
                             i += 1
                         Case SiteListBox.Items(i).SubItems(1).Text = "Veszélyes (Adatbázis szerint)"
-                            toberrint = "RB:" & SiteListBox.Items(i).Text
+                            Line = "RB:" & SiteListBox.Items(i).Text
                             If i = SiteListBox.Items.Count - 1 Then
-                                Fullstr &= toberrint
+                                Fullstr &= Line
                             Else
-                                Fullstr &= toberrint & vbCrLf
+                                Fullstr &= Line & vbCrLf
                             End If
                             i += 1
                         Case SiteListBox.Items(i).SubItems(1).Text = "Megbízható (Adatbázis szerint)"
-                            toberrint = "RW:" & SiteListBox.Items(i).Text
+                            Line = "RW:" & SiteListBox.Items(i).Text
                             If i = SiteListBox.Items.Count - 1 Then
-                                Fullstr &= toberrint
+                                Fullstr &= Line
                             Else
-                                Fullstr &= toberrint & vbCrLf
+                                Fullstr &= Line & vbCrLf
                             End If
                             i += 1
                         Case Else
@@ -138,19 +137,18 @@ Public Class MainPanel
         If SiteListBox.SelectedItems.Count = 0 Then
             Exit Sub
         Else
-            Dim msgst As MsgBoxStyle = MsgBoxStyle.Question Or MsgBoxStyle.YesNo
-            Dim remsg As String = ""
-            Dim erroutput As String = MsgBox("Tényleg el szeretnéd távolítani ezt a weboldalt a listáról?" & vbCrLf & SiteListBox.SelectedItems(0).SubItems(0).Text, msgst, "Figyelem")
-            Select Case erroutput
-                Case 6 ' Yes
+            Dim RemovedSite As String = ""
+            Dim Answer As MsgBoxResult = MsgBox("Tényleg el szeretnéd távolítani ezt a weboldalt a listáról?" & vbCrLf & SiteListBox.SelectedItems(0).SubItems(0).Text, MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Figyelem")
+            Select Case Answer
+                Case MsgBoxResult.Yes
                     ' User lists are checked before the database lists. A database entry only gets
-                    ' a message, so remsg stays empty.
+                    ' a message, so RemovedSite stays empty.
                     If WSites.Contains(SiteListBox.SelectedItems(0).Text) Then
-                        remsg = SiteListBox.SelectedItems(0).Text
+                        RemovedSite = SiteListBox.SelectedItems(0).Text
                         WSites.Remove(SiteListBox.SelectedItems(0).Text)
                         SiteListBox.Items.Remove(SiteListBox.SelectedItems(0))
                     ElseIf BSites.Contains(SiteListBox.SelectedItems(0).Text) Then
-                        remsg = SiteListBox.SelectedItems(0).Text
+                        RemovedSite = SiteListBox.SelectedItems(0).Text
                         BSites.Remove(SiteListBox.SelectedItems(0).Text)
                         SiteListBox.Items.Remove(SiteListBox.SelectedItems(0))
                     ElseIf RWSites.Contains(SiteListBox.SelectedItems(0).Text) Then
@@ -160,16 +158,13 @@ Public Class MainPanel
                     End If
                     ' SList is only touched when an entry was really removed from WSites or
                     ' BSites.
-                    If remsg = "" Then
-                    Else
-                        SList.Remove(remsg)
-                    End If
+                    If RemovedSite <> "" Then SList.Remove(RemovedSite)
                     ' Saving comes before LoadDatabase and the reload, so the rebuilt view starts
                     ' from the list already written.
                     SaveSiteList()
                     LoadDatabase()
                     MainPanel_Load(Me, EventArgs.Empty)
-                Case 7 ' No
+                Case MsgBoxResult.No
             End Select
         End If
 
@@ -181,20 +176,20 @@ Public Class MainPanel
     Private Sub MainPanel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SiteListBox.Items.Clear()
         LoadDatabase()
-        For Each foo As String In WSites
-            SiteListBox.Items.Add(foo)
+        For Each Site As String In WSites
+            SiteListBox.Items.Add(Site)
             SiteListBox.Items(SiteListBox.Items.Count - 1).SubItems.Add("Megbízható")
         Next
-        For Each foo2 As String In BSites
-            SiteListBox.Items.Add(foo2)
+        For Each Site As String In BSites
+            SiteListBox.Items.Add(Site)
             SiteListBox.Items(SiteListBox.Items.Count - 1).SubItems.Add("Veszélyes")
         Next
-        For Each foo3 As String In RWSites
-            SiteListBox.Items.Add(foo3)
+        For Each Site As String In RWSites
+            SiteListBox.Items.Add(Site)
             SiteListBox.Items(SiteListBox.Items.Count - 1).SubItems.Add("Megbízható (Adatbázis szerint)")
         Next
-        For Each foo4 As String In RBSites
-            SiteListBox.Items.Add(foo4)
+        For Each Site As String In RBSites
+            SiteListBox.Items.Add(Site)
             SiteListBox.Items(SiteListBox.Items.Count - 1).SubItems.Add("Veszélyes (Adatbázis szerint)")
         Next
     End Sub
